@@ -14,4 +14,16 @@ Public Class FormSaisie
         End Select
     End Sub
 
+    Private Sub Button_Info_Click(sender As Object, e As EventArgs) Handles Button_Info.Click
+        Using f As New FormPopPuP
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub Button_AideEnvoi_Click(sender As Object, e As EventArgs) Handles Button_AideEnvoi.Click
+        Using f As New FormAideEnvoi
+            f.ShowDialog(Me)
+        End Using
+    End Sub
+
 End Class
